@@ -41,7 +41,7 @@ Public Class VelerSoftware_GeneralPlugin
 
     ''' <summary>
     ''' Starts the file or address through the shell, and waits for it to end when Attendre is
-    ''' True.
+    ''' True. Returns the process started.
     ''' </summary>
     Public Shared Function RunProcess(ByVal Fichier As String, ByVal Style As ProcessWindowStyle, ByVal Arguments As String, ByVal Attendre As Boolean)
         Dim Demarrage As New ProcessStartInfo(Fichier, Arguments) With {.WindowStyle = Style, .UseShellExecute = True}
@@ -54,6 +54,7 @@ Public Class VelerSoftware_GeneralPlugin
         If Attendre = True AndAlso Processus IsNot Nothing Then
             Processus.WaitForExit()
         End If
+        Return Processus
     End Function
 #End Region
 End Class
