@@ -1,4 +1,3 @@
-Imports System.Net.Mail
 Imports APPLIMAIL
 
 Public Class ApplimailTests
@@ -15,20 +14,9 @@ Public Class ApplimailTests
         Return fenetre
     End Function
 
-    ''' <summary>The message that the mailbox received after the count given.</summary>
-    Private Function Recu(ByVal avant As Integer) As String
-        Dim boite As String = Path.Combine(Environment.GetEnvironmentVariable("APPLIMAIL_MAILDIR"), "new")
-        Dim fichiers = Directory.GetFiles(boite).OrderBy(Function(f) File.GetLastWriteTimeUtc(f)).ToList()
-        Assert.Equal(avant + 1, fichiers.Count)
-        Return File.ReadAllText(fichiers.Last())
-    End Function
-
-    Private Function Decoder(ByVal partie As String) As String
-        Return Text.Encoding.UTF8.GetString(Convert.FromBase64String(partie.Substring(partie.IndexOf(vbLf & vbLf)).Trim()))
-    End Function
-
-    Private Function Nombre() As Integer
-        Return Directory.GetFiles(Path.Combine(Environment.GetEnvironmentVariable("APPLIMAIL_MAILDIR"), "new")).Length
+    ''' <summary>The files of the messages that the mailbox holds.</summary>
+    Private Function Messages() As String()
+        Return Directory.GetFiles(Path.Combine(Environment.GetEnvironmentVariable("APPLIMAIL_MAILDIR"), "new"))
     End Function
 
     <Fact>
@@ -48,13 +36,13 @@ Public Class ApplimailTests
 
     <Fact>
     Public Sub EnvoyerMailsTheFieldsToTheSupport()
-        Dim avant As Integer = Nombre()
+        Dim avant = Messages()
         Dim fenetre = Formulaire()
         Dim textes = Boites(Sub() fenetre.kryptonButton2.PerformClick())
-        Dim message As String = Recu(avant)
+        Dim message As String = File.ReadAllText(Messages().Except(avant).Single())
         Assert.Contains("Subject: TRIDENT NAVIGATOR [Suggestion]", message)
         Assert.Contains("To: contact@helpdesk.example", message)
-        Dim corps As String = Decoder(message)
+        Dim corps As String = Text.Encoding.UTF8.GetString(Convert.FromBase64String(message.Substring(message.IndexOf(vbLf & vbLf)).Trim()))
         Assert.Contains("Nom: Dupont Prénom:  Jean", corps)
         Assert.Contains("Contact: jean@example.org", corps)
         Assert.Contains("Logiciel: Trident Navigator Édition Professionnelle", corps)
@@ -67,14 +55,14 @@ Public Class ApplimailTests
     Public Sub EnvoyerWithTheBoxTickedAttachesTheFile()
         Dim piece As String = Path.GetTempFileName()
         File.WriteAllText(piece, "journal")
-        Dim avant As Integer = Nombre()
+        Dim avant = Messages()
         Dim fenetre = Formulaire()
         fenetre.kryptonTextBox4.Text = piece
         fenetre.pcjointecheck.Checked = True
         Dim textes = Boites(Sub() fenetre.kryptonButton2.PerformClick())
         Assert.Contains("Taille: 7", textes(0))
         Assert.Contains("Code: 0x1", textes(1))
-        Dim message As String = Recu(avant)
+        Dim message As String = File.ReadAllText(Messages().Except(avant).Single())
         Assert.Contains("filename=" & Path.GetFileName(piece), message)
         Assert.Contains(Convert.ToBase64String(Text.Encoding.UTF8.GetBytes("journal")), message)
         fenetre.Close()

@@ -13,6 +13,17 @@ Public Class TridentTests
         Return Path.Combine(dossier, "DALBELIX Software", "history.bin")
     End Function
 
+    ''' <summary>Shows the window as a dialog and clicks its OK once it is open.</summary>
+    Private Function Dialogue(ByVal fenetre As Form, ByVal ok As Button) As DialogResult
+        Dim resultat As DialogResult
+        Boites(Sub() resultat = fenetre.ShowDialog(),
+               Function()
+                   ok.PerformClick()
+                   Return True
+               End Function)
+        Return resultat
+    End Function
+
     <Fact>
     Public Sub StartOpensBinXMainWhichRecordsTheAddressesBrowsed()
         Dim historique As String = Donnees()
@@ -79,13 +90,7 @@ Public Class TridentTests
     Public Sub PropertiesWindowShowsTheAddressAndOkReturnsOk()
         Trident.My.MyProject.Forms.BinXMain.TURLIB.Text = "http://example.org/"
         Dim fenetre As New Fenêtre_Krypton2()
-        Dim resultat As DialogResult
-        Boites(Sub() resultat = fenetre.ShowDialog(),
-               Function()
-                   fenetre.button1.PerformClick()
-                   Return True
-               End Function)
-        Assert.Equal(DialogResult.OK, resultat)
+        Assert.Equal(DialogResult.OK, Dialogue(fenetre, fenetre.button1))
         Assert.Equal("http://example.org/", fenetre.label5.Text)
         Assert.Equal("En Ligne", fenetre.FZONE.Text)
     End Sub
@@ -93,13 +98,7 @@ Public Class TridentTests
     <Fact>
     Public Sub VersionWindowShowsTheVersionAndTheNotes()
         Dim fenetre As New Fenêtre_Krypton4()
-        Dim resultat As DialogResult
-        Boites(Sub() resultat = fenetre.ShowDialog(),
-               Function()
-                   fenetre.button1.PerformClick()
-                   Return True
-               End Function)
-        Assert.Equal(DialogResult.OK, resultat)
+        Assert.Equal(DialogResult.OK, Dialogue(fenetre, fenetre.button1))
         Assert.Equal("Nouvelles Fonctions de la Version " & GetType(BinXMain).Assembly.GetName().Version.ToString(), fenetre.Text)
         Assert.StartsWith("Nouveautés de la version de Trident Navigator", fenetre.TextBoxDescription.Text)
     End Sub
