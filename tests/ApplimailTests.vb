@@ -69,6 +69,20 @@ Public Class ApplimailTests
     End Sub
 
     <Fact>
+    Public Sub ParcourirCancelledLeavesTheAttachmentUnticked()
+        Dim fenetre = Formulaire()
+        Boites(Sub() fenetre.kryptonButton4.PerformClick(),
+               Function()
+                   Dim dialogue = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
+                   dialogue?.Close()
+                   Return dialogue IsNot Nothing
+               End Function)
+        Assert.False(fenetre.pcjointecheck.Checked)
+        Assert.Equal("", fenetre.kryptonTextBox4.Text)
+        fenetre.Close()
+    End Sub
+
+    <Fact>
     Public Sub EnvoyerShowsTheErrorWhenTheServerIsUnreachable()
         Dim serveur As String = Environment.GetEnvironmentVariable("APPLIMAIL_SMTP")
         Environment.SetEnvironmentVariable("APPLIMAIL_SMTP", "127.0.0.1:1")

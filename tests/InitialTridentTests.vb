@@ -4,17 +4,19 @@ Imports System.Threading
 Public Class InitialTridentTests
     ''' <summary>
     ''' Lays out a folder as a user has it (InitialTrident.exe beside config\dver.bin, the
-    ''' history under its APPDATA) with a program named Trident running, then answers the
-    ''' reset's prompts in a terminal.
+    ''' history, if historique, under its APPDATA) with a program named Trident running, then
+    ''' answers the reset's prompts in a terminal.
     ''' </summary>
-    Private Function Reinitialiser(ByVal reponse As String) As (dossier As String, trident As Process)
+    Private Function Reinitialiser(ByVal reponse As String, Optional ByVal historique As Boolean = True) As (dossier As String, trident As Process)
         Dim dossier As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(Path.Combine(dossier, "config"))
         Directory.CreateDirectory(Path.Combine(dossier, "DALBELIX Software"))
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "InitialTrident.exe"), Path.Combine(dossier, "InitialTrident.exe"))
         File.WriteAllText(Path.Combine(dossier, "config", "dver.bin"), "notes")
         File.WriteAllText(Path.Combine(dossier, "config", "old.bin"), "old")
-        File.WriteAllText(Path.Combine(dossier, "DALBELIX Software", "history.bin"), "http://example.org/")
+        If historique Then
+            File.WriteAllText(Path.Combine(dossier, "DALBELIX Software", "history.bin"), "http://example.org/")
+        End If
         File.Copy("/bin/sleep", Path.Combine(dossier, "Trident"))
         Dim trident As Process = Process.Start(Path.Combine(dossier, "Trident"), "60")
 
@@ -54,9 +56,11 @@ Public Class InitialTridentTests
         Return (dossier, trident)
     End Function
 
-    <Fact>
-    Public Sub ResetWithORebuildsConfigAndDeletesHistory()
-        Dim resultat = Reinitialiser("O")
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub ResetWithORebuildsConfigAndDeletesHistory(ByVal historique As Boolean)
+        Dim resultat = Reinitialiser("O", historique)
         Assert.True(resultat.trident.WaitForExit(5000))
         Assert.False(File.Exists(Path.Combine(resultat.dossier, "DALBELIX Software", "history.bin")))
         Dim config As String = Path.Combine(resultat.dossier, "config")

@@ -23,7 +23,7 @@ Public Class TridentInitializer
             ' The version file is moved to tmp so it survives the deletion of config, then
             ' moved back once config is rebuilt.
             My.Computer.FileSystem.MoveFile("" + Application.StartupPath + "\config\dver.bin", "" + Application.StartupPath + "\tmp\dver.bin", True)
-            FileIO.FileSystem.DeleteFile("" + Environment.GetEnvironmentVariable("APPDATA") + "\DALBELIX Software\history.bin", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            If FileIO.FileSystem.FileExists("" + Environment.GetEnvironmentVariable("APPDATA") + "\DALBELIX Software\history.bin") Then FileIO.FileSystem.DeleteFile("" + Environment.GetEnvironmentVariable("APPDATA") + "\DALBELIX Software\history.bin", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
             My.Computer.FileSystem.DeleteDirectory("" + Application.StartupPath + "\config", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
             ' The rebuilt folder holds only the default home page, the update flag and the
             ' returned version file.

@@ -63,9 +63,9 @@ Partial Public Class Fenêtre_Krypton1
             Variables.taille_fichierjoint = GetFileLen("" & Variables.pcs_derniererecup & "", CBool("True"), CBool("False"), "Octet")
             MessageBox.Show("L'envoi d'un fichier en pièce Jointe peut être long." & Environment.NewLine & "Veuillez laisser le processus travailler jusqu'à l'affichage du Message de Confirmation ou d'un éventuel Message d'Erreur." & Environment.NewLine & "" & Environment.NewLine & "Fichier: " & Variables.pcs_derniererecup & "" & Environment.NewLine & "Taille: " & Variables.taille_fichierjoint & "", "Support Assisté de Trident Navigator", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' The attachment path is also written into the message body.
-            Variables.resultante = Envoyer_Email("support@helpdesk.example", "contact@helpdesk.example", "smtp.orange.fr", "TRIDENT NAVIGATOR [" & Variables.sujet & "]", "Généré par l'envoi des Mails au Support" & Environment.NewLine & "Nom: " & Variables.nom & " Prénom:  " & Variables.prenom & "" & Environment.NewLine & "Contact: " & Variables.mail & "" & Environment.NewLine & "Logiciel: Trident Navigator " & Variables.eduition & "" & Environment.NewLine & "Répertoire Hôte du Fichier Joint: " & Variables.pcs_derniererecup & "" & Environment.NewLine & "Sujet: " & Variables.sujet & "" & Environment.NewLine & "" & Environment.NewLine & "Message: " & Variables.message & "" & Environment.NewLine & "Fin du Message", "" & Variables.pcs_derniererecup & "", "support@helpdesk.example", "<SMTP_PASSWORD>")
+            Variables.resultante = Envoyer_Email("support@helpdesk.example", "contact@helpdesk.example", "smtp.orange.fr", "TRIDENT NAVIGATOR [" & Variables.sujet & "]", "Généré par l'envoi des Mails au Support" & Environment.NewLine & "Nom: " & Variables.nom & " Prénom:  " & Variables.prenom & "" & Environment.NewLine & "Contact: " & Variables.mail & "" & Environment.NewLine & "Logiciel: Trident Navigator " & Variables.eduition & "" & Environment.NewLine & "Répertoire Hôte du Fichier Joint: " & Variables.pcs_derniererecup & "" & Environment.NewLine & "Sujet: " & Variables.sujet & "" & Environment.NewLine & "" & Environment.NewLine & "Message: " & Variables.message & "" & Environment.NewLine & "Fin du Message", "" & Variables.pcs_derniererecup & "", "support@helpdesk.example", Configuration.ConfigurationManager.AppSettings("Mot_De_Passe"))
         Else
-            Variables.resultante = Envoyer_Email("support@helpdesk.example", "contact@helpdesk.example", "smtp.orange.fr", "TRIDENT NAVIGATOR [" & Variables.sujet & "]", "Généré par l'envoi des Mails au Support" & Environment.NewLine & "Nom: " & Variables.nom & " Prénom:  " & Variables.prenom & "" & Environment.NewLine & "Contact: " & Variables.mail & "" & Environment.NewLine & "Logiciel: Trident Navigator " & Variables.eduition & "" & Environment.NewLine & "Sujet: " & Variables.sujet & "" & Environment.NewLine & "" & Environment.NewLine & "Message: " & Variables.message & "" & Environment.NewLine & "Fin du Message", "", "support@helpdesk.example", "<SMTP_PASSWORD>")
+            Variables.resultante = Envoyer_Email("support@helpdesk.example", "contact@helpdesk.example", "smtp.orange.fr", "TRIDENT NAVIGATOR [" & Variables.sujet & "]", "Généré par l'envoi des Mails au Support" & Environment.NewLine & "Nom: " & Variables.nom & " Prénom:  " & Variables.prenom & "" & Environment.NewLine & "Contact: " & Variables.mail & "" & Environment.NewLine & "Logiciel: Trident Navigator " & Variables.eduition & "" & Environment.NewLine & "Sujet: " & Variables.sujet & "" & Environment.NewLine & "" & Environment.NewLine & "Message: " & Variables.message & "" & Environment.NewLine & "Fin du Message", "", "support@helpdesk.example", Configuration.ConfigurationManager.AppSettings("Mot_De_Passe"))
         End If
 
 
@@ -99,11 +99,12 @@ Partial Public Class Fenêtre_Krypton1
     End Sub
 
     Public Sub kryptonButton4_Click(sender As Object, e As EventArgs)
-        openFileDialog1.ShowDialog.ToString()
-        Variables.recup_emplacementpcjointe = openFileDialog1.FileName
-        kryptonTextBox4.Text = "" & Variables.recup_emplacementpcjointe & ""
-        ' Picking a file ticks the attachment box, so it is sent unless the user unticks it.
-        pcjointecheck.Checked = True
+        If openFileDialog1.ShowDialog() = DialogResult.OK Then
+            Variables.recup_emplacementpcjointe = openFileDialog1.FileName
+            kryptonTextBox4.Text = "" & Variables.recup_emplacementpcjointe & ""
+            ' Picking a file ticks the attachment box, so it is sent unless the user unticks it.
+            pcjointecheck.Checked = True
+        End If
     End Sub
 
     Public Sub aProposToolStripMenuItem_Click(sender As Object, e As EventArgs)
