@@ -51,7 +51,10 @@ Public Class InitialTridentTests
                 terminal.StandardInput.Write(etape.touches)
                 terminal.StandardInput.Flush()
             Next
-            Assert.True(terminal.WaitForExit(30000), sortie.ToString())
+            Dim fini As Boolean = terminal.WaitForExit(30000)
+            SyncLock sortie
+                Assert.True(fini, sortie.ToString())
+            End SyncLock
         End Using
         Return (dossier, trident)
     End Function
