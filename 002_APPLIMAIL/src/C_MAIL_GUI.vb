@@ -60,7 +60,7 @@ Partial Public Class Fenêtre_Krypton1
             ' The path comes from the text box, so a path typed by hand is used as well as one
             ' picked with Parcourir.
             Variables.pcs_derniererecup = kryptonTextBox4.Text
-            Variables.taille_fichierjoint = GetFileLen("" & Variables.pcs_derniererecup & "", CBool("True"), CBool("False"), "Octet")
+            Variables.taille_fichierjoint = GetFileLen("" & Variables.pcs_derniererecup & "", True, False, "Octet")
             MessageBox.Show("L'envoi d'un fichier en pièce Jointe peut être long." & Environment.NewLine & "Veuillez laisser le processus travailler jusqu'à l'affichage du Message de Confirmation ou d'un éventuel Message d'Erreur." & Environment.NewLine & "" & Environment.NewLine & "Fichier: " & Variables.pcs_derniererecup & "" & Environment.NewLine & "Taille: " & Variables.taille_fichierjoint & "", "Support Assisté de Trident Navigator", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' The attachment path is also written into the message body.
             Variables.resultante = Envoyer_Email("support@helpdesk.example", "contact@helpdesk.example", "smtp.orange.fr", "TRIDENT NAVIGATOR [" & Variables.sujet & "]", "Généré par l'envoi des Mails au Support" & Environment.NewLine & "Nom: " & Variables.nom & " Prénom:  " & Variables.prenom & "" & Environment.NewLine & "Contact: " & Variables.mail & "" & Environment.NewLine & "Logiciel: Trident Navigator " & Variables.eduition & "" & Environment.NewLine & "Répertoire Hôte du Fichier Joint: " & Variables.pcs_derniererecup & "" & Environment.NewLine & "Sujet: " & Variables.sujet & "" & Environment.NewLine & "" & Environment.NewLine & "Message: " & Variables.message & "" & Environment.NewLine & "Fin du Message", "" & Variables.pcs_derniererecup & "", "support@helpdesk.example", Configuration.ConfigurationManager.AppSettings("Mot_De_Passe"))
@@ -79,7 +79,7 @@ Partial Public Class Fenêtre_Krypton1
     End Sub
 
     Public Sub kryptonButton3_Click(sender As Object, e As EventArgs) 'Déclaration de Confidentialité
-        RunProcess("http://support.example/dcf.html", ProcessWindowStyle.Normal, "", CBool("False"))
+        RunProcess("http://support.example/dcf.html", ProcessWindowStyle.Normal, "", False)
     End Sub
 
     ''' <summary>
