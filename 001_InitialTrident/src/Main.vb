@@ -22,15 +22,15 @@ Public Class TridentInitializer
             Console.WriteLine("Opération en Cours...")
             ' The version file is moved to tmp so it survives the deletion of config, then
             ' moved back once config is rebuilt.
-            My.Computer.FileSystem.MoveFile("" + Application.StartupPath + "\config\dver.bin", "" + Application.StartupPath + "\tmp\dver.bin", True)
-            If FileIO.FileSystem.FileExists("" + Environment.GetEnvironmentVariable("APPDATA") + "\DALBELIX Software\history.bin") Then FileIO.FileSystem.DeleteFile("" + Environment.GetEnvironmentVariable("APPDATA") + "\DALBELIX Software\history.bin", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
-            My.Computer.FileSystem.DeleteDirectory("" + Application.StartupPath + "\config", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.MoveFile(Application.StartupPath + "\config\dver.bin", Application.StartupPath + "\tmp\dver.bin", True)
+            If FileIO.FileSystem.FileExists(Environment.GetEnvironmentVariable("APPDATA") + "\DALBELIX Software\history.bin") Then FileIO.FileSystem.DeleteFile(Environment.GetEnvironmentVariable("APPDATA") + "\DALBELIX Software\history.bin", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteDirectory(Application.StartupPath + "\config", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
             ' The rebuilt folder holds only the default home page, the update flag and the
             ' returned version file.
-            My.Computer.FileSystem.CreateDirectory("" + Application.StartupPath + "\config")
-            My.Computer.FileSystem.WriteAllText("" + Application.StartupPath + "\config\home.bin", "http://www.google.fr", False, System.Text.Encoding.UTF8)
-            My.Computer.FileSystem.WriteAllText("" + Application.StartupPath + "\config\activemaj.bin", "True", False, System.Text.Encoding.UTF8)
-            My.Computer.FileSystem.MoveFile("" + Application.StartupPath + "\tmp\dver.bin", "" + Application.StartupPath + "\config\dver.bin", True)
+            My.Computer.FileSystem.CreateDirectory(Application.StartupPath + "\config")
+            My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\config\home.bin", "http://www.google.fr", False, System.Text.Encoding.UTF8)
+            My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\config\activemaj.bin", "True", False, System.Text.Encoding.UTF8)
+            My.Computer.FileSystem.MoveFile(Application.StartupPath + "\tmp\dver.bin", Application.StartupPath + "\config\dver.bin", True)
             Console.WriteLine("Opération Terminée !!")
             Console.WriteLine("Appuyez sur une touche pour continuer.")
             Console.ReadKey(False)

@@ -25,8 +25,8 @@ Public Class BinXMain
         If e.KeyCode = Keys.Enter Then
             webBrowser1.Navigate(TURLIB.Text)
             ' Each address browsed is a line of the history that Fenêtre1 shows.
-            _computer.FileSystem.CreateDirectory("" & Environment.GetEnvironmentVariable("APPDATA") & "\DALBELIX Software")
-            _computer.FileSystem.WriteAllText("" & Environment.GetEnvironmentVariable("APPDATA") & "\DALBELIX Software\history.bin", TURLIB.Text & Environment.NewLine, True, System.Text.Encoding.UTF8)
+            _computer.FileSystem.CreateDirectory(Environment.GetEnvironmentVariable("APPDATA") & "\DALBELIX Software")
+            _computer.FileSystem.WriteAllText(Environment.GetEnvironmentVariable("APPDATA") & "\DALBELIX Software\history.bin", TURLIB.Text & Environment.NewLine, True, System.Text.Encoding.UTF8)
         End If
     End Sub
 End Class

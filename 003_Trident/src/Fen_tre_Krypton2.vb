@@ -13,18 +13,18 @@ Partial Public Class Fenêtre_Krypton2
         ' The address comes from TURLIB's text, not from webBrowser1.
         URI_FINAL = BinXMain.TURLIB.Text
 
-        label5.Text = "" & URI_FINAL & ""
+        label5.Text = URI_FINAL
 
-        FPRINCIPALE.Text = "Propriétés de " & varPRI & ""
-        FTITLE.Text = "" & varTITLE & ""
-        FSTATE.Text = "" & varSTATE & ""
+        FPRINCIPALE.Text = "Propriétés de " & varPRI
+        FTITLE.Text = varTITLE
+        FSTATE.Text = varSTATE
         If varZONE = False Then
             FZONE.Text = "En Ligne"
         Else
             FZONE.Text = "Hors Ligne"
         End If
 
-        FTYPE.Text = "" & varTYPE & ""
+        FTYPE.Text = varTYPE
 
     End Sub
 

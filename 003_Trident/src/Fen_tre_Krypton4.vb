@@ -5,12 +5,12 @@ Partial Public Class Fenêtre_Krypton4
 
         ' The version from _manager.Info replaces the placeholder set in the designer title.
         varVERSIONR = _manager.Info.Version.ToString()
-        Me.Text = "Nouvelles Fonctions de la Version " & varVERSIONR & ""
+        Me.Text = "Nouvelles Fonctions de la Version " & varVERSIONR
 
         ' Read as UTF-8 from the config folder beside the executable.
-        varNEW = _computer.FileSystem.ReadAllText("" & Application.StartupPath & "\config\dver.bin", System.Text.Encoding.UTF8)
+        varNEW = _computer.FileSystem.ReadAllText(Application.StartupPath & "\config\dver.bin", System.Text.Encoding.UTF8)
 
-        TextBoxDescription.Text = "" & varNEW & ""
+        TextBoxDescription.Text = varNEW
 
 
     End Sub
