@@ -1,14 +1,6 @@
-Imports System.Data.Odbc
-Imports System.Data.OleDb
-Imports Microsoft.Win32
-Imports System.Security.Cryptography
-Imports System.Data.Sql
 Imports ComponentFactory.Krypton.Toolkit
 Imports VelerSoftware_GeneralPlugin
 Imports Plugin
-Imports System.Net.NetworkInformation
-Imports System.Net.Sockets
-Imports System.Net.Mail
 
 Partial Public Class Fenêtre_Krypton1
     Inherits KryptonForm
