@@ -18,7 +18,7 @@ Module Variables
     Public nom = New Object
     Public prenom = New Object
     Public mail = New Object
-    Public eduition = New Object
+    Public edition = New Object
     Public sujet = New Object
     Public message = New Object
     Public determiner_pcsjointechecked = New Object
